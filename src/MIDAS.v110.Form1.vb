@@ -1,0 +1,7 @@
+Public Class Form1
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Form5.Show()
+        Me.Hide()
+    End Sub
+End Class
