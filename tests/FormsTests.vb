@@ -1,7 +1,3 @@
-Imports System.IO
-Imports System.Windows.Forms
-Imports Xunit
-
 ' Forms under Mono must not be driven from parallel tests: every test that shows a form is in this class.
 ' What the program writes to standard output, where the Excel stand-in prints each cell, is kept in output.
 Public Class FormsTests
