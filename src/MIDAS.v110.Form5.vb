@@ -168,7 +168,7 @@ Public Class Form5
         ' The low-frequency formulas hard-code omega as 2*PI*1e9, so the low-frequency
         ' Y-parameters must be taken at 1 GHz. Only the high-frequency rows use the entered centre
         ' frequency, held in H38.
-        objworksheet.cells(34, 1) = "=((1/(2*PI.GRECO()*1000000000)))*(COMP.IMMAGINARIO(B32))"
+        objworksheet.cells(34, 1) = "=-((1/(2*PI.GRECO()*1000000000)))*(COMP.IMMAGINARIO(D32))"
         ' B34 is the series resistance, -Re(1/Y12), because the series branch admittance is -Y12.
         objworksheet.cells(34, 2) = "=-(COMP.PARTE.REALE(D32))"
         objworksheet.cells(34, 3) = "=-((1/(2*PI.GRECO()*1000000000))*(1/(COMP.IMMAGINARIO(B33))))"

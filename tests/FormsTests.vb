@@ -64,6 +64,8 @@ Public Class FormsTests
         Next
         Assert.Contains("H38 = 240000000", cells)
         Assert.Contains("A39 = 180000000", cells)
+        ' The inductance comes from the series branch, -1/Y12 in D32, not from 1/Y11, which holds the shunt branch too.
+        Assert.Contains("A34 = =-((1/(2*PI.GRECO()*1000000000)))*(COMP.IMMAGINARIO(D32))", cells)
     End Sub
 
     <Fact>
